@@ -1,0 +1,7 @@
+Public Class frmAbout
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        'Close the About dialog box.
+        Me.Close()
+    End Sub
+End Class
