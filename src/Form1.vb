@@ -10,7 +10,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'When the form loads, the current date is put into the date form.
-        DateTimePicker1.Text = Now.Date
+        DateTimePicker1.Value = Now.Date
     End Sub
 
 
@@ -91,7 +91,7 @@ Public Class Form1
             month7 = month6
         End If
 
-        If (month5 = 1 Or month5 = 3 Or month5 = 5 Or month5 = 7 Or month5 = 8 Or month5 = 10 Or month5 = 12) AndAlso day3 >= 31 Then
+        If (month5 = 1 Or month5 = 3 Or month5 = 5 Or month5 = 7 Or month5 = 8 Or month5 = 10 Or month5 = 12) AndAlso day3 >= 30 Then
             day4 = day3 - 31
             month6 = month5 + 1
             month7 = month6
@@ -132,7 +132,7 @@ Public Class Form1
             Case Is > now_date
                 ' Future dates show no age, and the picker goes back to today.
                 MessageBox.Show("Invalid input.", "", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-                DateTimePicker1.Text = Now.Date
+                DateTimePicker1.Value = Now.Date
                 'If it is good, show the date.
             Case Else
                 ' These come from the last ValueChanged, not from this click.
@@ -149,7 +149,7 @@ Public Class Form1
         rtbYear.Text = ""
         rtbMonth.Text = ""
         rtbDay.Text = ""
-        DateTimePicker1.Text = Now.Date
+        DateTimePicker1.Value = Now.Date
 
 
     End Sub
