@@ -91,7 +91,7 @@ Public Class Form1
             month7 = month6
         End If
 
-        If (month5 = 1 Or month5 = 3 Or month5 = 5 Or month5 = 7 Or month5 = 8 Or month5 = 10 Or month5 = 12) AndAlso day3 >= 30 Then
+        If (month5 = 1 Or month5 = 3 Or month5 = 5 Or month5 = 7 Or month5 = 8 Or month5 = 10 Or month5 = 12) AndAlso day3 >= 31 Then
             day4 = day3 - 31
             month6 = month5 + 1
             month7 = month6
@@ -109,7 +109,7 @@ Public Class Form1
             month7 = month6
         End If
 
-        If month5 = 0 AndAlso day3 >= 30 Then
+        If month5 = 0 AndAlso day3 >= 31 Then
             day4 = day3 - 31
             month6 = month5 + 1
             month7 = month6
