@@ -1,0 +1,93 @@
+'Two tests making forms on two threads at once can crash Mono's WinForms.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class Form1Tests
+
+    'Makes and shows Form1 as the program does when it starts.
+    Private Shared Function OpenForm1() As Form1
+        Dim form As New Form1()
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared Sub ShowAge(form As Form1, birth As Date)
+        form.DateTimePicker1.Value = birth
+        form.btnShowAge.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub OpensWithTodayInThePicker()
+        Using form = OpenForm1()
+            Assert.Equal(Today, form.DateTimePicker1.Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShowAgeOfABirthdayTodayIsWholeYears()
+        Using form = OpenForm1()
+            'Twenty years back keeps 29 February on 29 February.
+            ShowAge(form, Today.AddYears(-20))
+            Assert.Equal("20", form.rtbYear.Text)
+            Assert.Equal("0", form.rtbMonth.Text)
+            Assert.Equal("0", form.rtbDay.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShowAgeNeverGivesANegativeDayCount()
+        Using form = OpenForm1()
+            Dim lastMonth As Integer = Today.AddMonths(-1).Month
+            For day = 1 To Date.DaysInMonth(2000, lastMonth)
+                ShowAge(form, New Date(2000, lastMonth, day))
+                Assert.True(CInt(form.rtbDay.Text) >= 0, $"{lastMonth}/{day}/2000 gives day {form.rtbDay.Text}")
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FutureDateIsRefused()
+        Using form = OpenForm1()
+            Dim dialog As Form = Nothing
+            Using closer As New Timer() With {.Interval = 200}
+                AddHandler closer.Tick,
+                    Sub()
+                        dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                        If dialog IsNot Nothing Then closer.Stop() : dialog.Close()
+                    End Sub
+                closer.Start()
+                ShowAge(form, Today.AddDays(1))
+            End Using
+            Assert.NotNull(dialog)
+            Assert.Equal(Today, form.DateTimePicker1.Value)
+            Assert.Equal("", form.rtbYear.Text & form.rtbMonth.Text & form.rtbDay.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ResetEmptiesTheBoxes()
+        Using form = OpenForm1()
+            ShowAge(form, Today.AddYears(-1))
+            form.btnReset.PerformClick()
+            Assert.Equal(Today, form.DateTimePicker1.Value)
+            Assert.Equal("", form.rtbYear.Text & form.rtbMonth.Text & form.rtbDay.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindow()
+        Dim form = OpenForm1()
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensTheDialogAndOKClosesIt()
+        Using form = OpenForm1()
+            form.AboutToolStripMenuItem.PerformClick()
+            Dim about = Application.OpenForms.OfType(Of frmAbout)().Single()
+            Assert.True(about.Visible)
+            about.btnOK.PerformClick()
+            Assert.True(about.IsDisposed)
+        End Using
+    End Sub
+End Class
