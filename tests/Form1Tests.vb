@@ -3,7 +3,7 @@
 
 Public Class Form1Tests
 
-    'Makes and shows Form1 as the program does when it starts.
+    'Makes and shows Form1, the program's main form.
     Private Shared Function OpenForm1() As Form1
         Dim form As New Form1()
         form.Show()
@@ -13,6 +13,11 @@ Public Class Form1Tests
     Private Shared Sub ShowAge(form As Form1, birth As Date)
         form.DateTimePicker1.Value = birth
         form.btnShowAge.PerformClick()
+    End Sub
+
+    Private Shared Sub AssertTodayAndNoAge(form As Form1)
+        Assert.Equal(Today, form.DateTimePicker1.Value)
+        Assert.Equal("", form.rtbYear.Text & form.rtbMonth.Text & form.rtbDay.Text)
     End Sub
 
     <Fact>
@@ -58,8 +63,7 @@ Public Class Form1Tests
                 ShowAge(form, Today.AddDays(1))
             End Using
             Assert.NotNull(dialog)
-            Assert.Equal(Today, form.DateTimePicker1.Value)
-            Assert.Equal("", form.rtbYear.Text & form.rtbMonth.Text & form.rtbDay.Text)
+            AssertTodayAndNoAge(form)
         End Using
     End Sub
 
@@ -68,8 +72,7 @@ Public Class Form1Tests
         Using form = OpenForm1()
             ShowAge(form, Today.AddYears(-1))
             form.btnReset.PerformClick()
-            Assert.Equal(Today, form.DateTimePicker1.Value)
-            Assert.Equal("", form.rtbYear.Text & form.rtbMonth.Text & form.rtbDay.Text)
+            AssertTodayAndNoAge(form)
         End Using
     End Sub
 
