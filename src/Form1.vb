@@ -34,8 +34,8 @@ Public Class Form1
         input_day = DateTimePicker1.Value.Day
         input_year = DateTimePicker1.Value.Year
 
-        'Test whether or not the year is a leap year.
-        If input_year Mod 4 = 0 Then
+        'Test whether or not this year is a leap year.
+        If Now.Year Mod 4 = 0 Then
             leap = True
         Else
             leap = False
@@ -46,17 +46,18 @@ Public Class Form1
             ' When the birth day is past today's day, a month's worth of days is borrowed. For
             ' example, today April 5 and birth day 20: month2 = 31, day3 = 36 - 20 = 16, month3 =
             ' 3.
-            If leap = True Then month2 = 31 Else If leap = False Then month2 = 29
+            If leap = True Then month2 = 29 Else If leap = False Then month2 = 28
             Select Case Now.Month
-                Case 1, 3, 5, 7, 8, 10, 12
-                    month2 = 32
-                Case 4, 6, 9, 11
+                Case 1, 2, 4, 6, 8, 9, 11
                     month2 = 31
+                Case 5, 7, 10, 12
+                    month2 = 30
             End Select
             month3 = Now.Month - 1
             day2 = Now.Day + month2
             day3 = day2 - input_day
-            day4 = day3
+            ' A birth day that the borrowed month lacks counts from that month's last day.
+            day4 = Math.Max(day3, Now.Day)
         Else
             month3 = Now.Month
             day3 = Now.Day - input_day
@@ -85,31 +86,31 @@ Public Class Form1
 
 
         'Handle fringe cases.
-        If (month5 = 4 Or month5 = 6 Or month5 = 9 Or month5 = 11) AndAlso day3 >= 30 Then
+        If (month3 = 4 Or month3 = 6 Or month3 = 9 Or month3 = 11) AndAlso day3 >= 30 Then
             day4 = day3 - 30
             month6 = month5 + 1
             month7 = month6
         End If
 
-        If (month5 = 1 Or month5 = 3 Or month5 = 5 Or month5 = 7 Or month5 = 8 Or month5 = 10 Or month5 = 12) AndAlso day3 >= 31 Then
+        If (month3 = 1 Or month3 = 3 Or month3 = 5 Or month3 = 7 Or month3 = 8 Or month3 = 10 Or month3 = 12) AndAlso day3 >= 31 Then
             day4 = day3 - 31
             month6 = month5 + 1
             month7 = month6
         End If
 
-        If leap = True AndAlso month5 = 2 AndAlso day3 >= 29 Then
+        If leap = True AndAlso month3 = 2 AndAlso day3 >= 29 Then
             day4 = day3 - 29
             month6 = month5 + 1
             month7 = month6
         End If
 
-        If leap = False AndAlso month5 = 2 AndAlso day3 >= 28 Then
+        If leap = False AndAlso month3 = 2 AndAlso day3 >= 28 Then
             day4 = day3 - 28
             month6 = month5 + 1
             month7 = month6
         End If
 
-        If month5 = 0 AndAlso day3 >= 31 Then
+        If month3 = 0 AndAlso day3 >= 31 Then
             day4 = day3 - 31
             month6 = month5 + 1
             month7 = month6

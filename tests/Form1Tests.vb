@@ -39,13 +39,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ShowAgeNeverGivesANegativeDayCount()
+    Public Sub ShowAgeMatchesTheCalendar()
         Using form = OpenForm1()
-            Dim lastMonth As Integer = Today.AddMonths(-1).Month
-            For day = 1 To Date.DaysInMonth(2000, lastMonth)
-                ShowAge(form, New Date(2000, lastMonth, day))
-                Assert.True(CInt(form.rtbDay.Text) >= 0, $"{lastMonth}/{day}/2000 gives day {form.rtbDay.Text}")
-            Next
+            'Four years back hold every month of a leap and of a common birth year.
+            Dim birth As Date = Today.AddYears(-4)
+            Do While birth <= Today
+                'Whole months until the birth day is reached, then the days since.
+                Dim months = (Today.Year - birth.Year) * 12 + Today.Month - birth.Month + If(Today.Day < birth.Day, -1, 0)
+                Dim days = (Today - birth.AddMonths(months)).Days
+                ShowAge(form, birth)
+                Assert.Equal($"{birth:d}: {months \ 12} {months Mod 12} {days}",
+                             $"{birth:d}: {form.rtbYear.Text} {form.rtbMonth.Text} {form.rtbDay.Text}")
+                birth = birth.AddDays(1)
+            Loop
         End Using
     End Sub
 
