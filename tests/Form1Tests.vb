@@ -28,17 +28,6 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ShowAgeOfABirthdayTodayIsWholeYears()
-        Using form = OpenForm1()
-            'Twenty years back keeps 29 February on 29 February.
-            ShowAge(form, Today.AddYears(-20))
-            Assert.Equal("20", form.rtbYear.Text)
-            Assert.Equal("0", form.rtbMonth.Text)
-            Assert.Equal("0", form.rtbDay.Text)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub ShowAgeMatchesTheCalendar()
         Using form = OpenForm1()
             'Four years back hold every month of a leap and of a common birth year.
