@@ -3,7 +3,7 @@ Imports Microsoft.VisualBasic
 Public Class Form1
 
     'Declarations
-    Dim input_month, month2, month3, month4, month5, month6, month7, input_day, day2, day3, day4, input_year, year2, year3, year4 As Integer
+    Dim input_month, month2, month3, month5, month6, month7, input_day, day3, day4, input_year, year2, year3, year4 As Integer
     Dim leap As Boolean
 
 
@@ -54,8 +54,7 @@ Public Class Form1
                     month2 = 30
             End Select
             month3 = Now.Month - 1
-            day2 = Now.Day + month2
-            day3 = day2 - input_day
+            day3 = Now.Day + month2 - input_day
             ' A birth day that the borrowed month lacks counts from that month's last day.
             day4 = Math.Max(day3, Now.Day)
         Else
@@ -69,8 +68,7 @@ Public Class Form1
             ' Borrows a year when the birth month is past month3. For example, month3 = 3 and
             ' birth month 7: month5 = 15 - 7 = 8.
             year2 = Now.Year - 1
-            month4 = month3 + 12
-            month5 = month4 - input_month
+            month5 = month3 + 12 - input_month
             month6 = month5
             month7 = month6
         Else
