@@ -3,7 +3,7 @@ Imports Microsoft.VisualBasic
 Public Class Form1
 
     'Declarations
-    Dim input_month, month2, month3, month5, month6, month7, input_day, day3, day4, input_year, year2, year3, year4 As Integer
+    Dim input_month, month2, month3, month5, input_day, day3, day4, input_year, year2, year3 As Integer
     Dim leap As Boolean
 
 
@@ -69,55 +69,45 @@ Public Class Form1
             ' birth month 7: month5 = 15 - 7 = 8.
             year2 = Now.Year - 1
             month5 = month3 + 12 - input_month
-            month6 = month5
-            month7 = month6
         Else
             year2 = Now.Year
             month5 = month3 - input_month
-            month6 = month5
-            month7 = month6
         End If
 
         'Determine the number of years between the date of birth and the current date.
         year3 = year2 - input_year
-        year4 = year3
 
 
         'Handle fringe cases.
         If (month3 = 4 Or month3 = 6 Or month3 = 9 Or month3 = 11) AndAlso day3 >= 30 Then
             day4 = day3 - 30
-            month6 = month5 + 1
-            month7 = month6
+            month5 = month5 + 1
         End If
 
         If (month3 = 1 Or month3 = 3 Or month3 = 5 Or month3 = 7 Or month3 = 8 Or month3 = 10 Or month3 = 12) AndAlso day3 >= 31 Then
             day4 = day3 - 31
-            month6 = month5 + 1
-            month7 = month6
+            month5 = month5 + 1
         End If
 
         If leap = True AndAlso month3 = 2 AndAlso day3 >= 29 Then
             day4 = day3 - 29
-            month6 = month5 + 1
-            month7 = month6
+            month5 = month5 + 1
         End If
 
         If leap = False AndAlso month3 = 2 AndAlso day3 >= 28 Then
             day4 = day3 - 28
-            month6 = month5 + 1
-            month7 = month6
+            month5 = month5 + 1
         End If
 
         If month3 = 0 AndAlso day3 >= 31 Then
             day4 = day3 - 31
-            month6 = month5 + 1
-            month7 = month6
+            month5 = month5 + 1
         End If
 
         ' A month count of 12 or more rolls into one extra year.
-        If month6 >= 12 Then
-            month7 = (month6 - 12)
-            year4 = year3 + 1
+        If month5 >= 12 Then
+            month5 = month5 - 12
+            year3 = year3 + 1
         End If
 
     End Sub
@@ -135,8 +125,8 @@ Public Class Form1
                 'If it is good, show the date.
             Case Else
                 ' These come from the last ValueChanged, not from this click.
-                rtbYear.Text = year4
-                rtbMonth.Text = month7
+                rtbYear.Text = year3
+                rtbMonth.Text = month5
                 rtbDay.Text = day4
         End Select
 
