@@ -3,7 +3,7 @@ Imports Microsoft.VisualBasic
 Public Class Form1
 
     'Declarations
-    Dim input_month, month2, month3, month5, input_day, day3, day4, input_year, year2, year3 As Integer
+    Dim input_month, borrowed_days, end_month, months, input_day, raw_days, days, input_year, end_year, years As Integer
     Dim leap As Boolean
 
 
@@ -44,70 +44,70 @@ Public Class Form1
         'Determine the number of days between the date of birth and the current date.
         If input_day > Now.Day Then
             ' When the birth day is past today's day, a month's worth of days is borrowed. For
-            ' example, today April 5 and birth day 20: month2 = 31, day3 = 36 - 20 = 16, month3 =
-            ' 3.
-            If leap = True Then month2 = 29 Else If leap = False Then month2 = 28
+            ' example, today April 5 and birth day 20: borrowed_days = 31, raw_days = 36 - 20 =
+            ' 16, end_month = 3.
+            If leap = True Then borrowed_days = 29 Else If leap = False Then borrowed_days = 28
             Select Case Now.Month
                 Case 1, 2, 4, 6, 8, 9, 11
-                    month2 = 31
+                    borrowed_days = 31
                 Case 5, 7, 10, 12
-                    month2 = 30
+                    borrowed_days = 30
             End Select
-            month3 = Now.Month - 1
-            day3 = Now.Day + month2 - input_day
+            end_month = Now.Month - 1
+            raw_days = Now.Day + borrowed_days - input_day
             ' A birth day that the borrowed month lacks counts from that month's last day.
-            day4 = Math.Max(day3, Now.Day)
+            days = Math.Max(raw_days, Now.Day)
         Else
-            month3 = Now.Month
-            day3 = Now.Day - input_day
-            day4 = day3
+            end_month = Now.Month
+            raw_days = Now.Day - input_day
+            days = raw_days
         End If
 
         'Determine the number of months between the date of birth and the current date.
-        If input_month > month3 Then
-            ' Borrows a year when the birth month is past month3. For example, month3 = 3 and
-            ' birth month 7: month5 = 15 - 7 = 8.
-            year2 = Now.Year - 1
-            month5 = month3 + 12 - input_month
+        If input_month > end_month Then
+            ' Borrows a year when the birth month is past end_month. For example, end_month = 3
+            ' and birth month 7: months = 15 - 7 = 8.
+            end_year = Now.Year - 1
+            months = end_month + 12 - input_month
         Else
-            year2 = Now.Year
-            month5 = month3 - input_month
+            end_year = Now.Year
+            months = end_month - input_month
         End If
 
         'Determine the number of years between the date of birth and the current date.
-        year3 = year2 - input_year
+        years = end_year - input_year
 
 
         'Handle fringe cases.
-        If (month3 = 4 Or month3 = 6 Or month3 = 9 Or month3 = 11) AndAlso day3 >= 30 Then
-            day4 = day3 - 30
-            month5 = month5 + 1
+        If (end_month = 4 Or end_month = 6 Or end_month = 9 Or end_month = 11) AndAlso raw_days >= 30 Then
+            days = raw_days - 30
+            months = months + 1
         End If
 
-        If (month3 = 1 Or month3 = 3 Or month3 = 5 Or month3 = 7 Or month3 = 8 Or month3 = 10 Or month3 = 12) AndAlso day3 >= 31 Then
-            day4 = day3 - 31
-            month5 = month5 + 1
+        If (end_month = 1 Or end_month = 3 Or end_month = 5 Or end_month = 7 Or end_month = 8 Or end_month = 10 Or end_month = 12) AndAlso raw_days >= 31 Then
+            days = raw_days - 31
+            months = months + 1
         End If
 
-        If leap = True AndAlso month3 = 2 AndAlso day3 >= 29 Then
-            day4 = day3 - 29
-            month5 = month5 + 1
+        If leap = True AndAlso end_month = 2 AndAlso raw_days >= 29 Then
+            days = raw_days - 29
+            months = months + 1
         End If
 
-        If leap = False AndAlso month3 = 2 AndAlso day3 >= 28 Then
-            day4 = day3 - 28
-            month5 = month5 + 1
+        If leap = False AndAlso end_month = 2 AndAlso raw_days >= 28 Then
+            days = raw_days - 28
+            months = months + 1
         End If
 
-        If month3 = 0 AndAlso day3 >= 31 Then
-            day4 = day3 - 31
-            month5 = month5 + 1
+        If end_month = 0 AndAlso raw_days >= 31 Then
+            days = raw_days - 31
+            months = months + 1
         End If
 
         ' A month count of 12 or more rolls into one extra year.
-        If month5 >= 12 Then
-            month5 = month5 - 12
-            year3 = year3 + 1
+        If months >= 12 Then
+            months = months - 12
+            years = years + 1
         End If
 
     End Sub
@@ -125,9 +125,9 @@ Public Class Form1
                 'If it is good, show the date.
             Case Else
                 ' These come from the last ValueChanged, not from this click.
-                rtbYear.Text = year3
-                rtbMonth.Text = month5
-                rtbDay.Text = day4
+                rtbYear.Text = years
+                rtbMonth.Text = months
+                rtbDay.Text = days
         End Select
 
 
